@@ -67,7 +67,6 @@ Public Class Form1
                 ' The run ends when the lap count reaches the repeat setting.
                 If sRepeated = CDbl(回数.Text) Then
                     Me.スタートストップボタン.Text = "スタート"
-                    Me.AxWindowsMediaPlayer1.Ctlcontrols.stop()
                     Call 設定ON()
 
 
@@ -77,7 +76,6 @@ Public Class Form1
                     Timer2.Enabled = False
                 Else
                     Me.スタートストップボタン.Text = "停止"
-                    Me.AxWindowsMediaPlayer1.Ctlcontrols.stop()
                     Call 設定OFF()
                     dTime3 = sHour & ":" & sMin & ":" & sSec
                     dTime = dTime3
@@ -125,17 +123,18 @@ Public Class Form1
         sSec = Me.NumericSec.Text
 
         sBeep秒前 = Me.Numeric秒前.Text
-        dTime3 = sHour & ":" & sMin & ":" & sSec
-        dTime1 = "00:00:" & sBeep秒前
         ' This check runs on every click, including stop and resume, before the button state is
         ' read.
         If sHour.ToString = 0 And sMin.ToString = 0 And sSec.ToString = 0 Then
             MsgBox("タイマーが設定されていません")
             Exit Sub
-        ElseIf sHour.ToString > 24 Or sHour.ToString < 0 Or sMin.ToString > 59 Or sMin.ToString < 0 Or sMin.ToString > 59 Or sMin.ToString < 0 Or sBeep秒前.ToString > 59 Or sBeep秒前.ToString < 0 Then
+        ElseIf sHour.ToString > 23 Or sHour.ToString < 0 Or sMin.ToString > 59 Or sMin.ToString < 0 Or sSec.ToString > 59 Or sSec.ToString < 0 Or sBeep秒前.ToString > 59 Or sBeep秒前.ToString < 0 Then
             MsgBox("有効な時間が設定されていません")
             Exit Sub
-        ElseIf dTime3.ToString < dTime1.ToString Then
+        End If
+        dTime3 = sHour & ":" & sMin & ":" & sSec
+        dTime1 = "00:00:" & sBeep秒前
+        If dTime3.ToString < dTime1.ToString Then
             MsgBox("有効な時間が設定されていません")
             Exit Sub
         End If
