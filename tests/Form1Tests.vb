@@ -64,7 +64,7 @@ Public Class Form1Tests
         End Try
     End Sub
 
-    ''' <summary>Clicks the button and returns the text of the message box it shows, or "" when none shows.</summary>
+    ''' <summary>Clicks the button and returns the text of the message box it shows (Mono's MessageBoxForm keeps it in msgbox_text), or "" when none shows.</summary>
     Private Function 押して文言(ボタン As Button) As String
         Dim 文言 = ""
         押して応える(ボタン, Sub(窓)
