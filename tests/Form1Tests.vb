@@ -85,8 +85,9 @@ Public Class Form1Tests
         Return False
     End Function
 
-    Private Function 設定が開いている() As Boolean
-        Return {f.NumericHour, f.NumericMin, f.NumericSec, f.回数設定, f.Numeric秒前}.All(Function(c) c.Enabled)
+    ''' <summary>The five settings that a run locks.</summary>
+    Private Function 設定欄() As NumericUpDown()
+        Return {f.NumericHour, f.NumericMin, f.NumericSec, f.回数設定, f.Numeric秒前}
     End Function
 
     <Fact>
@@ -113,7 +114,7 @@ Public Class Form1Tests
         設定(0, 0, 3, 2, 0)
         Assert.Equal("", 押して文言(f.スタートストップボタン))
         Assert.Equal("停止", f.スタートストップボタン.Text)
-        Assert.False({f.NumericHour, f.NumericMin, f.NumericSec, f.回数設定, f.Numeric秒前}.Any(Function(c) c.Enabled))
+        Assert.False(設定欄().Any(Function(c) c.Enabled))
         秒経過()
         Assert.Equal("0:00:02", f.TimerView.Text)
         Assert.Equal("0:00:01", f.経過.Text)
@@ -124,7 +125,7 @@ Public Class Form1Tests
         秒経過(2)
         Assert.Equal("2", f.回数.Text)
         Assert.Equal("スタート", f.スタートストップボタン.Text)
-        Assert.True(設定が開いている())
+        Assert.True(設定欄().All(Function(c) c.Enabled))
         Assert.False(f.Timer1.Enabled Or f.Timer2.Enabled)
     End Sub
 
@@ -190,7 +191,7 @@ Public Class Form1Tests
         Assert.Equal("0", f.回数.Text)
         Assert.Equal("", f.MediaFileLocate.Text)
         Assert.Equal("スタート", f.スタートストップボタン.Text)
-        Assert.True(設定が開いている())
+        Assert.True(設定欄().All(Function(c) c.Enabled))
         Assert.False(f.Timer1.Enabled Or f.Timer2.Enabled)
     End Sub
 
