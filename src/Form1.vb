@@ -85,8 +85,6 @@ Public Class Form1
     End Sub
 
     Private Sub Timer1reset()
-        Dim sHour2 As String = Me.NumericHour.Text
-        Dim sMin2 As Integer = Me.NumericMin.Text
         Me.スタートストップボタン.Text = "スタート"
         Timer1.Enabled = False
         Timer2.Enabled = False
@@ -116,7 +114,6 @@ Public Class Form1
         Dim sBeep秒前 As Integer
         Dim dTime1 As DateTime
         Dim dTime3 As DateTime
-        Dim sRepeated2 As Integer
 
         sHour = Me.NumericHour.Text
         sMin = Me.NumericMin.Text
@@ -145,7 +142,6 @@ Public Class Form1
             Case "スタート"
                 回数.Text = "0 "
                 経過.Text = "0:00:00"
-                sRepeated2 = Me.回数設定.Text
                 Me.スタートストップボタン.Text = "停止"
                 Call 設定OFF()
 
