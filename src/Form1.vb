@@ -102,12 +102,12 @@ Public Class Form1
         Call 設定ON()
     End Sub
 
-    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles リセットボタン.Click
+    Private Sub リセットボタン_Click(sender As Object, e As EventArgs) Handles リセットボタン.Click
         Call Timer1reset()
 
     End Sub
 
-    Private Sub スタートストップボタン_Click_1(sender As Object, e As EventArgs) Handles スタートストップボタン.Click
+    Private Sub スタートストップボタン_Click(sender As Object, e As EventArgs) Handles スタートストップボタン.Click
         Dim sHour As Integer
         Dim sMin As Integer
         Dim sSec As Integer
