@@ -1,7 +1,7 @@
 Public Class Form1
 
-    Private dTime As DateTime
-    Private dTime2 As DateTime
+    Private dRemaining As DateTime
+    Private dElapsed As DateTime
     ''' <summary>
     ''' Runs once a second. It re-reads the settings on every tick, counts down one second, beeps at
     ''' the warning point, and at zero counts a lap, sounds, and either reloads the interval or
@@ -9,13 +9,13 @@ Public Class Form1
     ''' </summary>
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
 
-        Dim dTime3 As DateTime
+        Dim dInterval As DateTime
         Dim sHour As Integer
         Dim sMin As Integer
         Dim sSec As Integer
         Dim sBeep秒前 As Integer
         Dim sRepeated As Integer
-        Dim dTime4 As DateTime
+        Dim dBeep秒前 As DateTime
 
         ' These controls are disabled while running (設定OFF), so they hold the values the run
         ' started with.
@@ -27,20 +27,20 @@ Public Class Form1
         ' Both times fall on the same default date, so the equality test below compares time of
         ' day only. For example, with a 0:01:30 interval and 10 here, the beep sounds 80 seconds
         ' after the lap starts.
-        dTime4 = "00:00:" & sBeep秒前
-        dTime3 = sHour & ":" & sMin & ":" & sSec
+        dBeep秒前 = "00:00:" & sBeep秒前
+        dInterval = sHour & ":" & sMin & ":" & sSec
 
         ' The countdown is reloaded as soon as it reaches 0:00:00, so it does not step below zero.
-        dTime = dTime.AddSeconds(-1)
-        Me.TimerView.Text = dTime
+        dRemaining = dRemaining.AddSeconds(-1)
+        Me.TimerView.Text = dRemaining
         '時間に達した場合beep音をならす
-        If dTime = dTime4 Then
+        If dRemaining = dBeep秒前 Then
             System.Media.SystemSounds.Beep.Play()
         End If
 
         ' A repeat count of 0 means laps repeat until stopped, as Label8 tells the user.
         If sRepeated = 0 Then
-            If dTime = CDate("0:00:00") Then
+            If dRemaining = CDate("0:00:00") Then
                 Me.回数.Text = CDbl(回数.Text) + 1
                 If Me.MediaFileLocate.Text = "" Then
                     System.Media.SystemSounds.Exclamation.Play()
@@ -49,11 +49,11 @@ Public Class Form1
                     Me.AxWindowsMediaPlayer1.Ctlcontrols.stop()
                     Me.AxWindowsMediaPlayer1.Ctlcontrols.play()
                 End If
-                dTime3 = sHour & ":" & sMin & ":" & sSec
-                dTime = dTime3
+                dInterval = sHour & ":" & sMin & ":" & sSec
+                dRemaining = dInterval
             End If
         Else
-            If dTime = CDate("0:00:00") Then
+            If dRemaining = CDate("0:00:00") Then
                 Me.回数.Text = CDbl(回数.Text) + 1
 
                 If Me.MediaFileLocate.Text = "" Then
@@ -70,15 +70,15 @@ Public Class Form1
                     Call 設定ON()
 
 
-                    dTime3 = sHour & ":" & sMin & ":00"
-                    dTime = dTime3
+                    dInterval = sHour & ":" & sMin & ":00"
+                    dRemaining = dInterval
                     Timer1.Enabled = False
                     Timer2.Enabled = False
                 Else
                     Me.スタートストップボタン.Text = "停止"
                     Call 設定OFF()
-                    dTime3 = sHour & ":" & sMin & ":" & sSec
-                    dTime = dTime3
+                    dInterval = sHour & ":" & sMin & ":" & sSec
+                    dRemaining = dInterval
                 End If
             End If
         End If
@@ -91,7 +91,7 @@ Public Class Form1
 
         Me.TimerView.Text = "00:00:00"
         Me.経過.Text = "00:00:00"
-        dTime2 = "00:00:00"
+        dElapsed = "00:00:00"
 
         Me.NumericHour.Text = "00"
         Me.NumericMin.Text = "00"
@@ -112,8 +112,8 @@ Public Class Form1
         Dim sMin As Integer
         Dim sSec As Integer
         Dim sBeep秒前 As Integer
-        Dim dTime1 As DateTime
-        Dim dTime3 As DateTime
+        Dim dBeep秒前 As DateTime
+        Dim dInterval As DateTime
 
         sHour = Me.NumericHour.Text
         sMin = Me.NumericMin.Text
@@ -129,9 +129,9 @@ Public Class Form1
             MsgBox("有効な時間が設定されていません")
             Exit Sub
         End If
-        dTime3 = sHour & ":" & sMin & ":" & sSec
-        dTime1 = "00:00:" & sBeep秒前
-        If dTime3.ToString < dTime1.ToString Then
+        dInterval = sHour & ":" & sMin & ":" & sSec
+        dBeep秒前 = "00:00:" & sBeep秒前
+        If dInterval.ToString < dBeep秒前.ToString Then
             MsgBox("有効な時間が設定されていません")
             Exit Sub
         End If
@@ -146,9 +146,9 @@ Public Class Form1
                 Call 設定OFF()
 
                 Me.経過.Text = "0:00:00"
-                dTime2 = "00:00:00"
-                dTime = dTime3
-                ' Timer2 counts elapsed time up in dTime2 at the same rate Timer1 counts down.
+                dElapsed = "00:00:00"
+                dRemaining = dInterval
+                ' Timer2 counts elapsed time up in dElapsed at the same rate Timer1 counts down.
                 Me.Timer1.Interval = 1000
                 Me.Timer1.Enabled = True
                 Me.Timer2.Interval = 1000
@@ -181,8 +181,8 @@ Public Class Form1
 
     End Sub
     Private Sub Timer2_Tick(sender As Object, e As EventArgs) Handles Timer2.Tick
-        dTime2 = dTime2.AddSeconds(1)
-        Me.経過.Text = dTime2
+        dElapsed = dElapsed.AddSeconds(1)
+        Me.経過.Text = dElapsed
     End Sub
 
     Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
