@@ -122,10 +122,10 @@ Public Class Form1
         sBeep秒前 = Me.Numeric秒前.Text
         ' This check runs on every click, including stop and resume, before the button state is
         ' read.
-        If sHour.ToString = 0 And sMin.ToString = 0 And sSec.ToString = 0 Then
+        If sHour = 0 And sMin = 0 And sSec = 0 Then
             MsgBox("タイマーが設定されていません")
             Exit Sub
-        ElseIf sHour.ToString > 23 Or sHour.ToString < 0 Or sMin.ToString > 59 Or sMin.ToString < 0 Or sSec.ToString > 59 Or sSec.ToString < 0 Or sBeep秒前.ToString > 59 Or sBeep秒前.ToString < 0 Then
+        ElseIf sHour > 23 Or sHour < 0 Or sMin > 59 Or sMin < 0 Or sSec > 59 Or sSec < 0 Or sBeep秒前 > 59 Or sBeep秒前 < 0 Then
             MsgBox("有効な時間が設定されていません")
             Exit Sub
         End If
