@@ -91,7 +91,7 @@ Public Class Form1Tests
     End Function
 
     <Fact>
-    Public Sub J1_起動()
+    Public Sub 起動()
         Assert.Same(GetType(Form1), GetType(Form1).Assembly.EntryPoint.DeclaringType)
         Assert.Equal("ラップ", f.Text)
         Dim 文字 = New List(Of String)
@@ -110,7 +110,7 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub J2_ラップ()
+    Public Sub ラップ()
         設定(0, 0, 3, 2, 0)
         Assert.Equal("", 押して文言(f.スタートストップボタン))
         Assert.Equal("停止", f.スタートストップボタン.Text)
@@ -130,7 +130,7 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub J2_回数設定0は止めるまで繰り返す()
+    Public Sub 回数設定0は止めるまで繰り返す()
         設定(0, 0, 1, 0, 0)
         押して文言(f.スタートストップボタン)
         秒経過(5)
@@ -140,7 +140,7 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub J3_開始前の確認()
+    Public Sub 開始前の確認()
         For Each 値 In {({0, 0, 0, 0}, "タイマーが設定されていません"),
                        ({0, 60, 0, 0}, "有効な時間が設定されていません"),
                        ({0, 0, 75, 0}, "有効な時間が設定されていません"),
@@ -158,7 +158,7 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub J4_停止と再開()
+    Public Sub 停止と再開()
         設定(0, 0, 2, 3, 0)
         f.MediaFileLocate.Text = "lap.mp3"
         押して文言(f.スタートストップボタン)
@@ -179,7 +179,7 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub J5_リセット()
+    Public Sub リセット()
         設定(1, 2, 3, 0, 0)
         f.MediaFileLocate.Text = "lap.mp3"
         押して文言(f.スタートストップボタン)
@@ -196,7 +196,7 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub J6_予告のBeep()
+    Public Sub 予告のBeep()
         設定(0, 0, 5, 1, 3)
         押して文言(f.スタートストップボタン)
         Assert.False(鳴る(Sub() 秒経過()))
@@ -205,7 +205,7 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub J7_ラップ終了の音()
+    Public Sub ラップ終了の音()
         ' A beep point equal to the interval is never reached, so only the lap end sounds.
         設定(0, 0, 2, 2, 2)
         押して文言(f.スタートストップボタン)
@@ -219,7 +219,7 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub J8_再生ファイルを選択()
+    Public Sub 再生ファイルを選択()
         Dim ファイル = IO.Path.Combine(IO.Path.GetTempPath(), "lap.mp3")
         IO.File.WriteAllText(ファイル, "")
         押して応える(f.音楽参照BTN, Sub(窓) 窓.Close())
@@ -234,7 +234,7 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub J9_最前面に表示()
+    Public Sub 最前面に表示()
         f.最前面に表示ToolStripMenuItem1.PerformClick()
         Assert.True(f.TopMost And f.最前面に表示ToolStripMenuItem1.Checked)
         f.最前面に表示ToolStripMenuItem1.PerformClick()
@@ -242,7 +242,7 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub J10_現在の日時()
+    Public Sub 現在の日時()
         Dim 期限 = Date.Now.AddSeconds(3)
         Do While f.現在の日付.Text = "" And Date.Now < 期限
             Application.DoEvents()
